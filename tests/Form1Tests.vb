@@ -56,7 +56,9 @@ Public Class Form1Tests
         Do Until File.Exists(opened) AndAlso File.ReadAllText(opened).EndsWith(vbLf) OrElse DateTime.Now > deadline
             Threading.Thread.Sleep(20)
         Loop
-        Return File.ReadAllText(opened)
+        Dim recorded = File.ReadAllText(opened)
+        Directory.Delete(folder, True)
+        Return recorded
     End Function
 
     <Fact>
